@@ -34,6 +34,44 @@ Partial Public Class frmMap
     End Sub
 
 
+    Private Sub tmrMap_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Longitude = frmMain.Longitude
+        Latitude = frmMain.Latitude
+        ' The track is kept in degrees, so it can be drawn again at any window size.
+        If blDimensioned Then ReDim Preserve oldpoints(oldpoints.Length)
+        oldpoints(oldpoints.Length - 1) = New PointF(Longitude, Latitude)
+        blDimensioned = True
+        frmMap_SizeChanged(sender, e)
+    End Sub
+
+    Private Sub frmMap_SizeChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If Not blDimensioned Then Return
+        ReDim points(oldpoints.Length - 1)
+        For i As Integer = 0 To oldpoints.Length - 1
+            points(i) = New PointF(MissionControl.Convert.LongitudeToCoordinates(oldpoints(i).X, Me), MissionControl.Convert.LatitudeToCoordinates(oldpoints(i).Y, Me))
+        Next
+
+        ' The ship's marker is centred on the last point.
+        x = points(points.Length - 1).X
+        y = points(points.Length - 1).Y
+        pictureCSM.Location = New Point(x - pictureCSM.Width / 2, y - pictureCSM.Height / 2)
+        pictureCSM.Visible = True
+
+        ' The shapes cover the client area, so the track is drawn on them.
+        ShapeContainer1.Refresh()
+        g = ShapeContainer1.CreateGraphics()
+        previousX = points(0).X
+        previousY = points(0).Y
+        For Each point As PointF In points
+            ' A jump of more than half the width crosses the 180 degree meridian, so the track goes
+            ' on from the other edge instead of across the map.
+            If Math.Abs(point.X - previousX) < ClientSize.Width / 2 Then g.DrawLine(redPen, previousX, previousY, point.X, point.Y)
+            previousX = point.X
+            previousY = point.Y
+        Next
+        g.Dispose()
+    End Sub
+
     Private Sub tmrGUI_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrGUI.Tick
         ' Val gives 0 when SimTime has no leading number, so zero time is shown then.
         lblTime.Text = "SET  " & MissionControl.Convert.SecondsToDateTimeSerial(Val(frmMain.SimTime))
