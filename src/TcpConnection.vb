@@ -26,10 +26,10 @@ Public Module TcpConnection
 
     End Sub
     ''' <summary>
-    ''' Connect must run first; until then tnSocket is Nothing.
+    ''' Closes the link. Before any Connect, or once the link is closed, there is nothing to close.
     ''' </summary>
     Public Sub Disconnect()
-        tnSocket.Disconnect(False)
+        If tnSocket IsNot Nothing AndAlso tnSocket.Connected Then tnSocket.Disconnect(False)
     End Sub
     Public Sub Send_old(ByVal Message As String)
         Dim strResp As String = String.Empty
