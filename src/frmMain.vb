@@ -283,6 +283,7 @@ Public Class frmMain
             .Location = New Point(width, height)
             frmConnection.Show()
             frmMap.Show()
+            frmGraph.Show()
         End With
     End Sub
 
