@@ -20,12 +20,13 @@ Public Class FormsTests
     End Sub
 
     <Fact>
-    Public Sub StartShowsConnectionAtBottomRightAndMap()
+    Public Sub StartShowsConnectionAtBottomRightMapAndGraphs()
         App.Forms.frmMain.Show()
 
         Dim connection = App.Forms.frmConnection
         Assert.True(connection.Visible)
         Assert.True(App.Forms.frmMap.Visible)
+        Assert.True(App.Forms.frmGraph.Visible)
         Dim area = Screen.PrimaryScreen.WorkingArea
         Assert.Equal(New Point(area.Width - connection.Width, area.Height - connection.Height), connection.Location)
         App.Forms.frmMain.Close()
@@ -45,6 +46,43 @@ Public Class FormsTests
         Assert.InRange(marker.Left + marker.Width / 2 - Convert.LongitudeToCoordinates(-80.0, map), -1, 1)
         Assert.InRange(marker.Top + marker.Height / 2 - Convert.LatitudeToCoordinates(28.5, map), -1, 1)
         map.Close()
+    End Sub
+
+    <Fact>
+    Public Sub GraphTickAddsAPointToEachChartAndTitlesIt()
+        Dim graph = App.Forms.frmGraph
+        Dim charts = {graph.chartAltitude, graph.chartAirspeed, graph.chartPitch, graph.chartRoll, graph.chartYaw}
+        Dim before = charts.Select(Function(c) c.Series(0).Points.Count).ToArray()
+        With App.Forms.frmMain
+            .SimTime = "100"
+            .Altitude = "250000"
+            .AirSpeed = "7800.4"
+            .Pitch = "0.5235987756"
+            .Roll = "-1.5707963268"
+            .Yaw = "3.1415926536"
+        End With
+
+        Tick(graph.tmrGraph)
+
+        Assert.Equal(before.Select(Function(n) n + 1), charts.Select(Function(c) c.Series(0).Points.Count))
+        Assert.Equal("Altitude (250,000m)", graph.chartAltitude.Titles(0).Text)
+        Assert.Equal("Airspeed (7,800m/s)", graph.chartAirspeed.Titles(0).Text)
+        Assert.Equal("Pitch (30.00°)", graph.chartPitch.Titles(0).Text)
+        Assert.Equal("Roll (-90.00°)", graph.chartRoll.Titles(0).Text)
+        Assert.Equal("Yaw (180.00°)", graph.chartYaw.Titles(0).Text)
+    End Sub
+
+    <Fact>
+    Public Sub GraphTickWithoutAirspeedAddsNoAirspeedPoint()
+        Dim graph = App.Forms.frmGraph
+        Dim before = graph.chartAirspeed.Series(0).Points.Count
+        App.Forms.frmMain.SimTime = "100"
+        App.Forms.frmMain.AirSpeed = "ERR12"
+
+        Tick(graph.tmrGraph)
+
+        Assert.Equal(before, graph.chartAirspeed.Series(0).Points.Count)
+        Assert.Equal("Airspeed N/A", graph.chartAirspeed.Titles(0).Text)
     End Sub
 
     <Fact>
