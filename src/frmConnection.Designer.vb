@@ -201,6 +201,7 @@ Partial Class frmConnection
         '
         'StatusStrip1
         '
+        Me.StatusStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripStatusConnection, Me.ToolStripStatusPaused, Me.ToolStripStatusAccel})
         Me.StatusStrip1.Location = New System.Drawing.Point(0, 262)
         Me.StatusStrip1.Name = "StatusStrip1"
         Me.StatusStrip1.Size = New System.Drawing.Size(265, 22)
