@@ -3,20 +3,7 @@ Imports System.Reflection
 Public Class FormsTests
 
     Public Sub New()
-        ' Windows Forms would show an error dialog and wait; the test gets the exception instead.
-        RemoveHandler Application.ThreadException, AddressOf Rethrow
-        AddHandler Application.ThreadException, AddressOf Rethrow
-    End Sub
-
-    Private Shared Sub Rethrow(ByVal sender As Object, ByVal e As Threading.ThreadExceptionEventArgs)
-        Throw e.Exception
-    End Sub
-
-    ''' <summary>
-    ''' Raises a timer's Tick as the timer itself does, so the handler the program wired runs.
-    ''' </summary>
-    Friend Shared Sub Tick(ByVal timer As Timer)
-        GetType(Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(timer, {EventArgs.Empty})
+        StartFresh()
     End Sub
 
     <Fact>
@@ -29,7 +16,6 @@ Public Class FormsTests
         Assert.True(App.Forms.frmGraph.Visible)
         Dim area = Screen.PrimaryScreen.WorkingArea
         Assert.Equal(New Point(area.Width - connection.Width, area.Height - connection.Height), connection.Location)
-        App.Forms.frmMain.Close()
     End Sub
 
     <Fact>
@@ -45,7 +31,6 @@ Public Class FormsTests
         Assert.True(marker.Visible)
         Assert.InRange(marker.Left + marker.Width / 2 - Convert.LongitudeToCoordinates(-80.0, map), -1, 1)
         Assert.InRange(marker.Top + marker.Height / 2 - Convert.LatitudeToCoordinates(28.5, map), -1, 1)
-        map.Close()
     End Sub
 
     <Fact>
