@@ -77,6 +77,12 @@ Public Class ConnectedTests
         Assert.Equal(75, main.gauFuelLevel.PictureBoxWhite.Height)
         Assert.Equal({"Connected", "Running", "Acc 1x"}, Status())
 
+        simulator.SetAnswer("SHIP:FOCUS:AtmConditions", "288.15,1.225,101325,0,0")
+        Tick(App.Forms.frmConnection.tmrTelemetryUpdate)
+        Tick(main.tmrVariables)
+        Tick(main.tmrGUI)
+        Assert.Equal("Temp      15.00°C", main.lblTemperature.Text)
+
         simulator.SetAnswer("ORB:Pause", "1")
         Tick(main.tmrGUI)
         Assert.Equal("Paused", Status()(1))
@@ -125,6 +131,16 @@ Public Class ConnectedTests
                       App.Forms.frmMap.tmrMap, App.Forms.frmMap.tmrGUI, App.Forms.frmGraph.tmrGraph}
         Assert.All(timers, Sub(timer) Assert.False(timer.Enabled))
         Assert.Equal({"Disconnected", "N/A", "N/A"}, Status())
+        Assert.Equal("client closed", simulator.WaitFor("client"))
+    End Sub
+
+    <Fact>
+    Public Sub ClosingMainWhileConnectedDropsTheLink()
+        Connect()
+        Assert.Equal("client connected", simulator.WaitFor("client"))
+
+        App.Forms.frmMain.Close()
+
         Assert.Equal("client closed", simulator.WaitFor("client"))
     End Sub
 

@@ -19,6 +19,13 @@ Public Class ConvertTests
     End Sub
 
     <Fact>
+    Public Sub TemperaturesAndAnglesConvert()
+        Assert.Equal(15.0, Convert.KelvinToCelcius(288.15), 9)
+        Assert.Equal(212.0, Convert.KelvinToFahrenheit(373.15), 9)
+        Assert.Equal(-90.0, Convert.RadiansToDegrees(-Math.PI / 2), 9)
+    End Sub
+
+    <Fact>
     Public Sub CoordinatesScaleWithTheWidth()
         Using map As New Form With {.ClientSize = New Size(720, 400)}
             Assert.Equal(360.0F, Convert.LongitudeToCoordinates(0, map))

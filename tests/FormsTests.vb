@@ -31,6 +31,47 @@ Public Class FormsTests
         Assert.True(marker.Visible)
         Assert.InRange(marker.Left + marker.Width / 2 - Convert.LongitudeToCoordinates(-80.0, map), -1, 1)
         Assert.InRange(marker.Top + marker.Height / 2 - Convert.LatitudeToCoordinates(28.5, map), -1, 1)
+
+        map.ClientSize = New Size(500, 300)
+        Assert.InRange(marker.Left + marker.Width / 2 - Convert.LongitudeToCoordinates(-80.0, map), -1, 1)
+    End Sub
+
+    <Fact>
+    Public Sub MapDisplayShowsTheClockAndScalesEarthAndMoonToTheWidth()
+        Dim map = App.Forms.frmMap
+        map.ClientSize = New Size(700, 400)
+        With App.Forms.frmMain
+            .SimTime = "3725"
+            .EarthMoonDistance = 385000000.0
+            .EarthSize = 6371010
+            .MoonSize = 1738090
+        End With
+
+        Tick(map.tmrGUI)
+
+        Assert.Equal("SET  01:02:05", map.lblTime.Text)
+        Assert.Equal(map.lineEarthMoonDistance.X1 + 500, map.lineEarthMoonDistance.X2)
+        Assert.Equal(12, map.shapeEarth.Width)
+        Assert.Equal(3, map.shapeMoon.Width)
+    End Sub
+
+    ''' <summary>
+    ''' The window state itself is left to the window manager, which the test display lacks.
+    ''' </summary>
+    <Fact>
+    Public Sub FullScreenButtonsToggleTheirWindows()
+        App.Forms.frmMain.Show()
+        Dim toggles = Sub(window As Form, button As Button)
+                          button.PerformClick()
+                          Assert.Equal(FormBorderStyle.None, window.FormBorderStyle)
+                          Assert.Equal("Exit Full Screen", button.Text)
+
+                          button.PerformClick()
+                          Assert.Equal(FormBorderStyle.Sizable, window.FormBorderStyle)
+                          Assert.Equal("Enter Full Screen", button.Text)
+                      End Sub
+        toggles(App.Forms.frmMain, App.Forms.frmMain.btnFullScreen)
+        toggles(App.Forms.frmMap, App.Forms.frmMap.btnFullScreen)
     End Sub
 
     <Fact>
