@@ -108,16 +108,11 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
                     g.DrawString(maximum.ToString("0"), labelFont, brush, plot.Left - g.MeasureString(maximum.ToString("0"), labelFont).Width, plot.Top - labelFont.Height \ 2)
                     g.DrawString(minimum.ToString("0"), labelFont, brush, plot.Left - g.MeasureString(minimum.ToString("0"), labelFont).Width, plot.Bottom - labelFont.Height \ 2)
                 End Using
-                ' X labels go under their points, each only where it clears the one before.
-                Dim labelEnd As Single = Single.MinValue
+                ' X labels go under their points, as many as fit side by side.
+                Dim labelWidth As Single = g.MeasureString(line.Points(0).XText, labelFont).Width
                 Using brush As New SolidBrush(area.AxisX.LabelStyle.ForeColor)
-                    For i As Integer = 0 To points.Length - 1
-                        Dim text As String = line.Points(i).XText
-                        Dim textWidth As Single = g.MeasureString(text, labelFont).Width
-                        If points(i).X - textWidth / 2 > labelEnd + 8 Then
-                            g.DrawString(text, labelFont, brush, points(i).X - textWidth / 2, plot.Bottom + 2)
-                            labelEnd = points(i).X + textWidth / 2
-                        End If
+                    For i As Integer = 0 To points.Length - 1 Step CInt(Math.Ceiling((labelWidth + 8) / stepX))
+                        g.DrawString(line.Points(i).XText, labelFont, brush, points(i).X - labelWidth / 2, plot.Bottom + 2)
                     Next
                 End Using
                 If points.Length > 1 Then
