@@ -16,6 +16,7 @@ Public Module TcpConnection
 
         remoteIPAddress = IPAddress.Parse(PIPAddress.Trim)
         ep = New IPEndPoint(remoteIPAddress, CInt(PPort.Trim))
+        If tnSocket IsNot Nothing Then tnSocket.Close()
         tnSocket = New Socket(AddressFamily.InterNetwork, SocketType.Stream, ProtocolType.Tcp)
 
         Try
@@ -47,7 +48,7 @@ Public Module TcpConnection
             Do
                 cwBytesWritten = tnSocket.Receive(recvBytes, recvBytes.Length, SocketFlags.None)
                 strResp += Encoding.ASCII.GetString(recvBytes, 0, cwBytesWritten)
-            Loop While cwBytesWritten = 256
+            Loop While cwBytesWritten = 256 AndAlso tnSocket.Available > 0
 
             'Got It ! 
             frmConnection.txtLog.Text = strResp + frmConnection.txtLog.Text
@@ -68,12 +69,12 @@ Public Module TcpConnection
 
             tnSocket.Send(sendBytes, sendBytes.Length, SocketFlags.None)
 
-            ' Reads until a Receive returns fewer than 256 bytes. For example, 300 bytes available
-            ' at once are read as 256, then 44.
+            ' Reads until a Receive returns fewer than 256 bytes or nothing more is waiting. For
+            ' example, 300 bytes available at once are read as 256, then 44.
             Do
                 cwBytesWritten = tnSocket.Receive(recvBytes, recvBytes.Length, SocketFlags.None)
                 strResp += Encoding.ASCII.GetString(recvBytes, 0, cwBytesWritten)
-            Loop While cwBytesWritten = 256
+            Loop While cwBytesWritten = 256 AndAlso tnSocket.Available > 0
 
             ' Removes every "Message=" echo, e.g. "VOL" with reply "VOL=12" gives "12".
             Response = strResp.Replace(Message + "=", "")

@@ -105,6 +105,12 @@ Public Class ConnectedTests
 
             Assert.Equal("SHIP:Count - 3" & vbCrLf & "earlier", .txtLog.Text)
         End With
+
+        ' A reply of exactly 256 bytes, the size of one read.
+        simulator.SetAnswer("FOCUS:Name", New String("A"c, 243))
+        Dim reply = Threading.Tasks.Task.Run(Function() TcpConnection.Send("FOCUS:Name"))
+        Assert.True(reply.Wait(5000), "Send waits for more of a 256-byte reply")
+        Assert.Equal(New String("A"c, 243) & vbCrLf, reply.Result)
     End Sub
 
     <Fact>
