@@ -17,6 +17,8 @@ Public Class frmConnection
     Private Sub btnDisconnect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDisconnect.Click
         btnConnect.Enabled = True
         btnDisconnect.Enabled = False
+        btnSend.Enabled = False
+        txtMessage.Enabled = False
 
         ' Stop all polling timers before closing the connection, so no later tick calls Send on a
         ' closed connection.

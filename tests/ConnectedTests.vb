@@ -137,6 +137,7 @@ Public Class ConnectedTests
                       App.Forms.frmMap.tmrMap, App.Forms.frmMap.tmrGUI, App.Forms.frmGraph.tmrGraph}
         Assert.All(timers, Sub(timer) Assert.False(timer.Enabled))
         Assert.Equal({"Disconnected", "N/A", "N/A"}, Status())
+        Assert.False(App.Forms.frmConnection.btnSend.Enabled)
         Assert.Equal("client closed", simulator.WaitFor("client"))
     End Sub
 
