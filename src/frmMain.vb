@@ -223,10 +223,11 @@ Public Class frmMain
 
         ' The ellipse size is twice the axis divided by 100000. For example, an SMa of 6,700,000
         ' gives a width of 134 px.
-        OvalShape1.Width = CInt(Val(SMa)) * 2 / 100000
-        OvalShape1.Height = CInt(Val(SMi)) * 2 / 100000
-        ' The gauge gets the emptied share. For example, 250 of 1000 fuel gives 100 - 25 = 75.
-        gauFuelLevel.SetLevel(100 - CInt(Val(FuelMass)) / CInt(Val(FuelMaxMass)) * 100)
+        OvalShape1.Width = Val(SMa) * 2 / 100000
+        OvalShape1.Height = Val(SMi) * 2 / 100000
+        ' The gauge gets the emptied share. For example, 250 of 1000 fuel gives 100 - 25 = 75; no
+        ' fuel capacity shows empty.
+        gauFuelLevel.SetLevel(If(CInt(Val(FuelMaxMass)) = 0, 100, 100 - CInt(Val(FuelMass)) / CInt(Val(FuelMaxMass)) * 100))
 
         If TcpConnection.Connected Then
             frmConnection.ToolStripStatusConnection.Text = "Connected"

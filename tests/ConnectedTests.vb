@@ -83,6 +83,15 @@ Public Class ConnectedTests
         Tick(main.tmrGUI)
         Assert.Equal("Temp      15.00°C", main.lblTemperature.Text)
 
+        ' An orbit around the Sun, and a ship with no fuel capacity.
+        simulator.SetAnswer("NAV:FOCUS:Elements2:Earth:0:0", "Sun,149600000000,0.01,0,0,0,0,0,0,149590000000,0,0,0,0,0,0,0,0,0")
+        simulator.SetAnswer("SHIP:FOCUS:DfltMaxFuelMass", "0")
+        Tick(App.Forms.frmConnection.tmrTelemetryUpdate)
+        Tick(main.tmrVariables)
+        Tick(main.tmrGUI)
+        Assert.Equal(New Size(2992000, 2991800), main.OvalShape1.Size)
+        Assert.Equal(100, main.gauFuelLevel.PictureBoxWhite.Height)
+
         simulator.SetAnswer("ORB:Pause", "1")
         Tick(main.tmrGUI)
         Assert.Equal("Paused", Status()(1))
