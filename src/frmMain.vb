@@ -136,12 +136,13 @@ Public Class frmMain
             MoonSize = 1738090
             EarthSize = 6371010
             ' Display, graph and map timers start only after the first parse while connected, so
-            ' they never show fields before they are filled.
-            If tmrGUI.Enabled = False Then tmrGUI.Enabled = True
-
-            If frmGraph.tmrGraph.Enabled = False Then frmGraph.tmrGraph.Enabled = True
-
-            If frmMap.tmrMap.Enabled = False Then frmMap.tmrMap.Enabled = True
+            ' they never show fields before they are filled. After that, a pause stops and restarts
+            ' the graph and map timers in tmrGUI_Tick.
+            If tmrGUI.Enabled = False Then
+                tmrGUI.Enabled = True
+                frmGraph.tmrGraph.Enabled = True
+                frmMap.tmrMap.Enabled = True
+            End If
             If frmMap.tmrGUI.Enabled = False Then frmMap.tmrGUI.Enabled = True
         End If
     End Sub
@@ -232,12 +233,12 @@ Public Class frmMain
         If TcpConnection.Connected Then
             frmConnection.ToolStripStatusConnection.Text = "Connected"
             ' The pause query is sent on every display tick. A reply of 0 is taken as running.
-            ' Pausing stops both graph and map timers, but only the graph timer is restarted here.
-            ' The map timer is restarted by tmrVariables_Tick.
+            ' Pausing stops both graph and map timers, and running restarts them.
             If TcpConnection.Send("orb:pause") = 0 Then
                 frmConnection.ToolStripStatusPaused.ForeColor = Color.Black
                 frmConnection.ToolStripStatusPaused.Text = "Running"
                 If frmGraph.tmrGraph.Enabled = False Then frmGraph.tmrGraph.Enabled = True
+                If frmMap.tmrMap.Enabled = False Then frmMap.tmrMap.Enabled = True
             Else
                 frmConnection.ToolStripStatusPaused.ForeColor = Color.Red
                 frmConnection.ToolStripStatusPaused.Text = "Paused"
