@@ -17,6 +17,7 @@ Partial Public Class frmMap
         ' starts at the client origin.
         g = CreateGraphics()
         g.DrawLine(orangePen, 0, 0, x, y)
+        g.Dispose()
     End Sub
 
     Private Sub btnHawaii_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHawaii.Click
@@ -24,6 +25,7 @@ Partial Public Class frmMap
         y = MissionControl.Convert.LatitudeToCoordinates(19.601194, Me)
         g = CreateGraphics()
         g.DrawLine(orangePen, 0, 0, x, y)
+        g.Dispose()
     End Sub
 
     Private Sub btnSriLanka_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSriLanka.Click
@@ -31,6 +33,7 @@ Partial Public Class frmMap
         y = MissionControl.Convert.LatitudeToCoordinates(7.612998, Me)
         g = CreateGraphics()
         g.DrawLine(orangePen, 0, 0, x, y)
+        g.Dispose()
     End Sub
 
 
