@@ -34,7 +34,7 @@ Public Module TcpConnection
     End Sub
     Public Sub Send_old(ByVal Message As String)
         Dim strResp As String = String.Empty
-        Dim cwBytesWritten As Integer = 0
+        Dim bytesReceived As Integer = 0
         Dim sendBytes As [Byte]() = Encoding.ASCII.GetBytes(Message & vbCrLf)
         Dim recvBytes As [Byte]() = New [Byte](255) {}
 
@@ -46,9 +46,9 @@ Public Module TcpConnection
             tnSocket.Send(sendBytes, sendBytes.Length, SocketFlags.None)
 
             Do
-                cwBytesWritten = tnSocket.Receive(recvBytes, recvBytes.Length, SocketFlags.None)
-                strResp += Encoding.ASCII.GetString(recvBytes, 0, cwBytesWritten)
-            Loop While cwBytesWritten = 256 AndAlso tnSocket.Available > 0
+                bytesReceived = tnSocket.Receive(recvBytes, recvBytes.Length, SocketFlags.None)
+                strResp += Encoding.ASCII.GetString(recvBytes, 0, bytesReceived)
+            Loop While bytesReceived = recvBytes.Length AndAlso tnSocket.Available > 0
 
             'Got It ! 
             frmConnection.txtLog.Text = strResp + frmConnection.txtLog.Text
@@ -60,7 +60,7 @@ Public Module TcpConnection
     End Sub
     Public Function Send(ByVal Message As String) As String
         Dim strResp As String = String.Empty
-        Dim cwBytesWritten As Integer = 0
+        Dim bytesReceived As Integer = 0
         Dim sendBytes As [Byte]() = Encoding.ASCII.GetBytes(Message & vbCrLf)
         Dim recvBytes As [Byte]() = New [Byte](255) {}
         Dim Response As String
@@ -72,9 +72,9 @@ Public Module TcpConnection
             ' Reads until a Receive returns fewer than 256 bytes or nothing more is waiting. For
             ' example, 300 bytes available at once are read as 256, then 44.
             Do
-                cwBytesWritten = tnSocket.Receive(recvBytes, recvBytes.Length, SocketFlags.None)
-                strResp += Encoding.ASCII.GetString(recvBytes, 0, cwBytesWritten)
-            Loop While cwBytesWritten = 256 AndAlso tnSocket.Available > 0
+                bytesReceived = tnSocket.Receive(recvBytes, recvBytes.Length, SocketFlags.None)
+                strResp += Encoding.ASCII.GetString(recvBytes, 0, bytesReceived)
+            Loop While bytesReceived = recvBytes.Length AndAlso tnSocket.Available > 0
 
             ' Removes every "Message=" echo, e.g. "VOL" with reply "VOL=12" gives "12".
             Response = strResp.Replace(Message + "=", "")
