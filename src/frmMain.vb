@@ -92,19 +92,17 @@ Public Class frmMain
             'On the third array of the string thruster variables
             '1 empty array, an array for each propellant tank (fuel tank, propellant tank)
             '1 empty array, an arry for each thruster
-            Dim StAndOrellim() As String
-            StVesselstatus2 = Split(Vesselstatus2, ",")
             ' The reply is split on ";" into flight, tank and thruster sections. Indexes 1 and 2
             ' below need at least three sections.
-            StAndOrellim = Split(Vesselstatus2, ";")
+            StVesselstatus2 = Split(Vesselstatus2, ";")
 
             Dim StFueltankCount() As String
-            StFueltankCount = Split(StAndOrellim(1), ",")
+            StFueltankCount = Split(StVesselstatus2(1), ",")
             ' The first field of each section is read as its count.
             FuelTankCount = StFueltankCount(0)
 
             Dim StThrusterCount() As String
-            StThrusterCount = Split(StAndOrellim(2), ",")
+            StThrusterCount = Split(StVesselstatus2(2), ",")
             ThrusterCount = StThrusterCount(0)
 
             StEngineGroupLevels = Split(EngineGroupLevels, ",")
