@@ -1,31 +1,31 @@
 Module Convert
     Function toJulian(ByVal aDate As Date) As Double
 
-        Dim Secs As Double = (aDate.Hour * 60 * 60 + aDate.Minute * 60 + aDate.Second) / 86400
-        Dim D2, A, B, JDt As Double
-        D2 = aDate.Day + Secs
-        B = aDate.Month
-        A = aDate.Year
+        Dim Fr As Double = (aDate.Hour * 60 * 60 + aDate.Minute * 60 + aDate.Second) / 86400
+        Dim D2, Yr, Mo, GregorianCorrection As Double
+        D2 = aDate.Day + Fr
+        Mo = aDate.Month
+        Yr = aDate.Year
         ' January and February count as months 13 and 14 of the previous year, so any leap day
         ' falls at the end of the counted year.
-        If B < 3 Then
-            B = B + 12
-            A = A - 1
+        If Mo < 3 Then
+            Mo = Mo + 12
+            Yr = Yr - 1
         End If
 
-        JDt = 2 - Math.Floor(A / 100) + Math.Floor(A / 400)
+        GregorianCorrection = 2 - Math.Floor(Yr / 100) + Math.Floor(Yr / 400)
 
         ' Julian days begin at noon, hence the half day. Example: 2000-01-01 12:00 gives
         ' 2451545.0.
-        toJulian = Math.Floor(1461 * (A + 4716) / 4) + Math.Floor(153 * (B + 1) / 5) + D2 + JDt - 1524.5
+        toJulian = Math.Floor(1461 * (Yr + 4716) / 4) + Math.Floor(153 * (Mo + 1) / 5) + D2 + GregorianCorrection - 1524.5
 
     End Function
     Function fromJulian(ByVal JDt As Double) As Date
 
-        Dim Yr As Double = JDt
+        Dim Yr As Double
         Dim Mo, N As Double
         ' Adding 0.5 moves the noon-based day start to midnight before the whole day is taken.
-        Dim Z As Double = Math.Floor(Yr + 0.5)
+        Dim Z As Double = Math.Floor(JDt + 0.5)
         Dim I As Double
         Dim D0 As Date
         Dim L As Double = Z + 68569
@@ -83,7 +83,7 @@ Module Convert
     End Function
     Function LongitudeToCoordinates(ByVal Degrees As Double, ByVal Form As Form) As Single
 
-        LongitudeToCoordinates = CSng(Val(Form.ClientSize.Width * (180 + Degrees) / 360))
+        LongitudeToCoordinates = CSng(Form.ClientSize.Width * (180 + Degrees) / 360)
 
     End Function
     Function LatitudeToCoordinates(ByVal Degrees As Double, ByVal Form As Form) As Single
@@ -91,7 +91,7 @@ Module Convert
         With Form.ClientSize
             ' The scale uses the width, so both axes match. The equator is at half height, and ±90
             ' degrees has no finite value.
-            LatitudeToCoordinates = CSng(Val(.Height / 2 - Form.ClientSize.Width * Math.Log(Math.Tan(Math.PI * Degrees / 180 / 2 + Math.PI / 4)) / (2 * Math.PI)))
+            LatitudeToCoordinates = CSng(.Height / 2 - Form.ClientSize.Width * Math.Log(Math.Tan(Math.PI * Degrees / 180 / 2 + Math.PI / 4)) / (2 * Math.PI))
         End With
 
     End Function
