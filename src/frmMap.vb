@@ -79,28 +79,28 @@ Partial Public Class frmMap
         ' Val gives 0 when SimTime has no leading number, so zero time is shown then.
         lblTime.Text = "SET  " & MissionControl.Convert.SecondsToDateTimeSerial(Val(frmMain.SimTime))
 
-        Dim EarthMoonDistancePx As Object
+        Dim DistancePerPx As Object
         ' Scale in distance units per pixel of client width. Every size below is divided by it.
-        EarthMoonDistancePx = frmMain.EarthMoonDistance / Me.ClientSize.Width
+        DistancePerPx = frmMain.EarthMoonDistance / Me.ClientSize.Width
 
-        Dim Px As Integer
-        Px = 200    'Earth Moon Distance in Px
+        Dim MarginPx As Integer
+        MarginPx = 200    'Width left beside the Earth Moon line in Px
 
 
         ' EarthMoonDistance divided by the scale equals ClientSize.Width, so the line is always
         ' width minus 200 px long. At 756 px wide, X2 = 84 + 556 = 640.
-        lineEarthMoonDistance.X2 = lineEarthMoonDistance.X1 + ((frmMain.EarthMoonDistance / EarthMoonDistancePx) - Px)
+        lineEarthMoonDistance.X2 = lineEarthMoonDistance.X1 + ((frmMain.EarthMoonDistance / DistancePerPx) - MarginPx)
 
         'resize shapes
         With shapeEarth
             ' Earth diameter in px = EarthSize × width ÷ EarthMoonDistance, so it grows with the
             ' window.
-            .Size = New Point(((frmMain.EarthSize) / EarthMoonDistancePx), ((frmMain.EarthSize) / EarthMoonDistancePx))
+            .Size = New Point(((frmMain.EarthSize) / DistancePerPx), ((frmMain.EarthSize) / DistancePerPx))
         End With
 
 
         With shapeMoon
-            .Size = New Point(((frmMain.MoonSize) / EarthMoonDistancePx), ((frmMain.MoonSize) / EarthMoonDistancePx))
+            .Size = New Point(((frmMain.MoonSize) / DistancePerPx), ((frmMain.MoonSize) / DistancePerPx))
         End With
 
         'reposition shapes
